@@ -24,4 +24,12 @@ public class PartsTests
         Assert.True(RenderFormats.Dump.StartUp);
     }
 
+    [Fact]
+    public void EachAssemblyTakesItsVersionFromItsConstants()
+    {
+        var expected = new Version(6, 6024, 1, 0);
+        Assert.Equal(expected, typeof(ObjectCode).Assembly.GetName().Version);
+        Assert.Equal(expected, typeof(vdScrollableControl.Dump).Assembly.GetName().Version);
+        Assert.Equal(expected, typeof(RenderFormats.Dump).Assembly.GetName().Version);
+    }
 }
