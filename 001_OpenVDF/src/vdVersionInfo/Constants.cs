@@ -20,9 +20,9 @@ namespace vdVersionInfo
         internal const string Converter = "3." + Minor + "." + RevisionMajor + "." + RevisionBuild;
 
         /// <summary>
-        /// Must match Minor by hand; nothing ties the two together.
+        /// The build identifier is the Minor string, so it moves whenever Minor changes.
         /// </summary>
-        internal const string build = "6024";
+        internal const string build = Minor;
 
         /// <summary>
         /// Each identifier names one library and must stay unchanged across builds for it to be

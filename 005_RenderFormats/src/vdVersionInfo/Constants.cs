@@ -21,7 +21,7 @@ namespace vdVersionInfo
 		internal const string
 			Standard = Major + "." + Minor + "." + RevisionMajor + "." + RevisionBuild,
 			Converter = "3" + "." + Minor + "." + RevisionMajor + "." + RevisionBuild,
-            build = "6024";
+            build = Minor;
 		/*
 		 * Un Standard asemblies GUID
 		 */
